@@ -251,7 +251,7 @@ Public Class AnaPencere
     End Sub
 
     Private Sub Pi_Click(sender As Object, e As EventArgs) Handles Pi.Click
-        TextBox1.Text = " 314159265359 "
+        TextBox1.Text = " 3,14159265359 "
     End Sub
 
     Private Sub Panel7_Paint(sender As Object, e As PaintEventArgs)

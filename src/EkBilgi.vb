@@ -1,0 +1,3 @@
+Public Class EkBilgi
+
+End Class
