@@ -74,11 +74,11 @@ Public Class AnaPencere
 
 
     Private Sub X_Click(sender As Object, e As EventArgs) Handles X.Click
-        ' Only this operator swallows a failed CDbl. Y, M and Z raise on empty or non-numeric
-        ' text.
+        ' A failed CDbl on empty or non-numeric text is swallowed before isaret is set, so the
+        ' operator and sayi1 stay as they were. Y, M and Z do the same.
         Try
-            isaret = "arti"
             sayi1 = CDbl(TextBox1.Text)
+            isaret = "arti"
             Label1.Text = CStr(sayi1) & " + "
             TextBox1.Text = ""
             ' After an operator, M and Z stay disabled until Eşittir enables them again. X and Y
@@ -92,36 +92,56 @@ Public Class AnaPencere
     End Sub
 
     Private Sub Y_Click_1(sender As Object, e As EventArgs) Handles Y.Click
-        isaret = "eksi"
-        sayi1 = CDbl(TextBox1.Text)
-        Label1.Text = CStr(sayi1) & " - "
-        TextBox1.Text = ""
-        M.Enabled = False
-        Z.Enabled = False
+        Try
+            sayi1 = CDbl(TextBox1.Text)
+            isaret = "eksi"
+            Label1.Text = CStr(sayi1) & " - "
+            TextBox1.Text = ""
+            M.Enabled = False
+            Z.Enabled = False
+
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub M_Click_1(sender As Object, e As EventArgs) Handles M.Click
-        isaret = "çarpı"
-        sayi1 = CDbl(TextBox1.Text)
-        Label1.Text = CStr(sayi1) & " * "
-        TextBox1.Text = ""
-        M.Enabled = False
-        Z.Enabled = False
+        Try
+            sayi1 = CDbl(TextBox1.Text)
+            isaret = "çarpı"
+            Label1.Text = CStr(sayi1) & " * "
+            TextBox1.Text = ""
+            M.Enabled = False
+            Z.Enabled = False
+
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub Z_Click_1(sender As Object, e As EventArgs) Handles Z.Click
-        isaret = "bölme"
-        sayi1 = CDbl(TextBox1.Text)
-        Label1.Text = CStr(sayi1) & " / "
-        TextBox1.Text = ""
-        M.Enabled = False
-        Z.Enabled = False
+        Try
+            sayi1 = CDbl(TextBox1.Text)
+            isaret = "bölme"
+            Label1.Text = CStr(sayi1) & " / "
+            TextBox1.Text = ""
+            M.Enabled = False
+            Z.Enabled = False
+
+        Catch ex As Exception
+
+        End Try
     End Sub
 
     Private Sub Eşittir_Click(sender As Object, e As EventArgs) Handles Eşittir.Click
         M.Enabled = True
         Z.Enabled = True
-        sayi2 = CDbl(TextBox1.Text)
+        ' An empty or non-numeric field leaves everything as it is.
+        Try
+            sayi2 = CDbl(TextBox1.Text)
+        Catch ex As Exception
+            Exit Sub
+        End Try
         If isaret = "arti" Then
             sonuc = sayi1 + sayi2
             Label1.Text = CStr(sayi1) & " + " & CStr(sayi2) & " = " & CStr(sonuc)
@@ -161,12 +181,15 @@ Public Class AnaPencere
 
     Private Sub Yarı2_Click(sender As Object, e As EventArgs) Handles Yarı2.Click
 
-        Dim degiskenin As Integer
-        ' CInt rounds the text to a whole number before halving. So "7" gives 3.5, but a
-        ' fractional entry loses its fraction first.
-        degiskenin = CInt(TextBox1.Text)
+        Dim degiskenin As Double
+        Try
+            degiskenin = CDbl(TextBox1.Text)
 
-        TextBox1.Text = CStr(degiskenin / 2.0)
+            TextBox1.Text = CStr(degiskenin / 2.0)
+
+        Catch ex As Exception
+
+        End Try
 
     End Sub
 

@@ -52,9 +52,11 @@ Public Class AnaPencereTests
     End Sub
 
     <Fact>
-    Public Sub ToplamaBoşAlandaHiçbirŞeyiDeğiştirmez()
+    Public Sub BoşAlandaİşlemlerHiçbirŞeyiDeğiştirmez()
         Dim p = Pencere()
-        p.X.PerformClick()
+        For Each tus In {p.X, p.Y, p.M, p.Z, p.Eşittir, p.Yarı2}
+            tus.PerformClick()
+        Next
         Assert.Equal(".", p.Label1.Text)
         Assert.Equal("", p.TextBox1.Text)
     End Sub
@@ -65,6 +67,9 @@ Public Class AnaPencereTests
         p.Chowa.PerformClick()
         p.Yarı2.PerformClick()
         Assert.Equal("3,5", p.TextBox1.Text)
+        ' A fraction is halved whole.
+        p.Yarı2.PerformClick()
+        Assert.Equal("1,75", p.TextBox1.Text)
     End Sub
 
     <Fact>
