@@ -39,16 +39,16 @@ Partial Class AnaPencere
         Me.X = New System.Windows.Forms.Button()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Yarı2 = New System.Windows.Forms.Button()
-        Me.Zerox = New System.Windows.Forms.Button()
-        Me.Huo = New System.Windows.Forms.Button()
-        Me.Chowa = New System.Windows.Forms.Button()
-        Me.Ehtevge = New System.Windows.Forms.Button()
-        Me.Avaxa = New System.Windows.Forms.Button()
-        Me.Utran = New System.Windows.Forms.Button()
-        Me.İllevas = New System.Windows.Forms.Button()
-        Me.Ouzratch = New System.Windows.Forms.Button()
-        Me.Plouw = New System.Windows.Forms.Button()
-        Me.Shereba = New System.Windows.Forms.Button()
+        Me.Sıfır = New System.Windows.Forms.Button()
+        Me.Dokuz = New System.Windows.Forms.Button()
+        Me.Yedi = New System.Windows.Forms.Button()
+        Me.Sekiz = New System.Windows.Forms.Button()
+        Me.Altı = New System.Windows.Forms.Button()
+        Me.Beş = New System.Windows.Forms.Button()
+        Me.Dört = New System.Windows.Forms.Button()
+        Me.Üç = New System.Windows.Forms.Button()
+        Me.İki = New System.Windows.Forms.Button()
+        Me.Bir = New System.Windows.Forms.Button()
         Me.ToolStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -227,116 +227,116 @@ Partial Class AnaPencere
         Me.Yarı2.Text = "/2"
         Me.Yarı2.UseVisualStyleBackColor = True
         '
-        'Zerox
+        'Sıfır
         '
-        Me.Zerox.AutoSize = True
-        Me.Zerox.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Zerox.ForeColor = System.Drawing.Color.Black
-        Me.Zerox.Location = New System.Drawing.Point(124, 417)
-        Me.Zerox.Name = "Zerox"
-        Me.Zerox.Size = New System.Drawing.Size(93, 99)
-        Me.Zerox.TabIndex = 34
-        Me.Zerox.Text = "0"
-        Me.Zerox.UseVisualStyleBackColor = True
+        Me.Sıfır.AutoSize = True
+        Me.Sıfır.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Sıfır.ForeColor = System.Drawing.Color.Black
+        Me.Sıfır.Location = New System.Drawing.Point(124, 417)
+        Me.Sıfır.Name = "Sıfır"
+        Me.Sıfır.Size = New System.Drawing.Size(93, 99)
+        Me.Sıfır.TabIndex = 34
+        Me.Sıfır.Text = "0"
+        Me.Sıfır.UseVisualStyleBackColor = True
         '
-        'Huo
+        'Dokuz
         '
-        Me.Huo.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Huo.ForeColor = System.Drawing.Color.Black
-        Me.Huo.Location = New System.Drawing.Point(223, 331)
-        Me.Huo.Name = "Huo"
-        Me.Huo.Size = New System.Drawing.Size(93, 80)
-        Me.Huo.TabIndex = 33
-        Me.Huo.Text = "9"
-        Me.Huo.UseVisualStyleBackColor = True
+        Me.Dokuz.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Dokuz.ForeColor = System.Drawing.Color.Black
+        Me.Dokuz.Location = New System.Drawing.Point(223, 331)
+        Me.Dokuz.Name = "Dokuz"
+        Me.Dokuz.Size = New System.Drawing.Size(93, 80)
+        Me.Dokuz.TabIndex = 33
+        Me.Dokuz.Text = "9"
+        Me.Dokuz.UseVisualStyleBackColor = True
         '
-        'Chowa
+        'Yedi
         '
-        Me.Chowa.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Chowa.ForeColor = System.Drawing.Color.Black
-        Me.Chowa.Location = New System.Drawing.Point(25, 331)
-        Me.Chowa.Name = "Chowa"
-        Me.Chowa.Size = New System.Drawing.Size(93, 80)
-        Me.Chowa.TabIndex = 32
-        Me.Chowa.Text = "7"
-        Me.Chowa.UseVisualStyleBackColor = True
+        Me.Yedi.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Yedi.ForeColor = System.Drawing.Color.Black
+        Me.Yedi.Location = New System.Drawing.Point(25, 331)
+        Me.Yedi.Name = "Yedi"
+        Me.Yedi.Size = New System.Drawing.Size(93, 80)
+        Me.Yedi.TabIndex = 32
+        Me.Yedi.Text = "7"
+        Me.Yedi.UseVisualStyleBackColor = True
         '
-        'Ehtevge
+        'Sekiz
         '
-        Me.Ehtevge.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Ehtevge.ForeColor = System.Drawing.Color.Black
-        Me.Ehtevge.Location = New System.Drawing.Point(124, 331)
-        Me.Ehtevge.Name = "Ehtevge"
-        Me.Ehtevge.Size = New System.Drawing.Size(93, 80)
-        Me.Ehtevge.TabIndex = 31
-        Me.Ehtevge.Text = "8"
-        Me.Ehtevge.UseVisualStyleBackColor = True
+        Me.Sekiz.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Sekiz.ForeColor = System.Drawing.Color.Black
+        Me.Sekiz.Location = New System.Drawing.Point(124, 331)
+        Me.Sekiz.Name = "Sekiz"
+        Me.Sekiz.Size = New System.Drawing.Size(93, 80)
+        Me.Sekiz.TabIndex = 31
+        Me.Sekiz.Text = "8"
+        Me.Sekiz.UseVisualStyleBackColor = True
         '
-        'Avaxa
+        'Altı
         '
-        Me.Avaxa.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Avaxa.ForeColor = System.Drawing.Color.Black
-        Me.Avaxa.Location = New System.Drawing.Point(223, 245)
-        Me.Avaxa.Name = "Avaxa"
-        Me.Avaxa.Size = New System.Drawing.Size(93, 80)
-        Me.Avaxa.TabIndex = 30
-        Me.Avaxa.Text = "6"
-        Me.Avaxa.UseVisualStyleBackColor = True
+        Me.Altı.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Altı.ForeColor = System.Drawing.Color.Black
+        Me.Altı.Location = New System.Drawing.Point(223, 245)
+        Me.Altı.Name = "Altı"
+        Me.Altı.Size = New System.Drawing.Size(93, 80)
+        Me.Altı.TabIndex = 30
+        Me.Altı.Text = "6"
+        Me.Altı.UseVisualStyleBackColor = True
         '
-        'Utran
+        'Beş
         '
-        Me.Utran.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Utran.ForeColor = System.Drawing.Color.Black
-        Me.Utran.Location = New System.Drawing.Point(124, 245)
-        Me.Utran.Name = "Utran"
-        Me.Utran.Size = New System.Drawing.Size(93, 80)
-        Me.Utran.TabIndex = 29
-        Me.Utran.Text = "5"
-        Me.Utran.UseVisualStyleBackColor = True
+        Me.Beş.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Beş.ForeColor = System.Drawing.Color.Black
+        Me.Beş.Location = New System.Drawing.Point(124, 245)
+        Me.Beş.Name = "Beş"
+        Me.Beş.Size = New System.Drawing.Size(93, 80)
+        Me.Beş.TabIndex = 29
+        Me.Beş.Text = "5"
+        Me.Beş.UseVisualStyleBackColor = True
         '
-        'İllevas
+        'Dört
         '
-        Me.İllevas.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.İllevas.ForeColor = System.Drawing.Color.Black
-        Me.İllevas.Location = New System.Drawing.Point(25, 245)
-        Me.İllevas.Name = "İllevas"
-        Me.İllevas.Size = New System.Drawing.Size(93, 80)
-        Me.İllevas.TabIndex = 28
-        Me.İllevas.Text = "4"
-        Me.İllevas.UseVisualStyleBackColor = True
+        Me.Dört.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Dört.ForeColor = System.Drawing.Color.Black
+        Me.Dört.Location = New System.Drawing.Point(25, 245)
+        Me.Dört.Name = "Dört"
+        Me.Dört.Size = New System.Drawing.Size(93, 80)
+        Me.Dört.TabIndex = 28
+        Me.Dört.Text = "4"
+        Me.Dört.UseVisualStyleBackColor = True
         '
-        'Ouzratch
+        'Üç
         '
-        Me.Ouzratch.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Ouzratch.ForeColor = System.Drawing.Color.Black
-        Me.Ouzratch.Location = New System.Drawing.Point(223, 159)
-        Me.Ouzratch.Name = "Ouzratch"
-        Me.Ouzratch.Size = New System.Drawing.Size(93, 80)
-        Me.Ouzratch.TabIndex = 27
-        Me.Ouzratch.Text = "3"
-        Me.Ouzratch.UseVisualStyleBackColor = True
+        Me.Üç.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Üç.ForeColor = System.Drawing.Color.Black
+        Me.Üç.Location = New System.Drawing.Point(223, 159)
+        Me.Üç.Name = "Üç"
+        Me.Üç.Size = New System.Drawing.Size(93, 80)
+        Me.Üç.TabIndex = 27
+        Me.Üç.Text = "3"
+        Me.Üç.UseVisualStyleBackColor = True
         '
-        'Plouw
+        'İki
         '
-        Me.Plouw.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Plouw.ForeColor = System.Drawing.Color.Black
-        Me.Plouw.Location = New System.Drawing.Point(124, 159)
-        Me.Plouw.Name = "Plouw"
-        Me.Plouw.Size = New System.Drawing.Size(93, 80)
-        Me.Plouw.TabIndex = 26
-        Me.Plouw.Text = "2"
-        Me.Plouw.UseVisualStyleBackColor = True
+        Me.İki.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.İki.ForeColor = System.Drawing.Color.Black
+        Me.İki.Location = New System.Drawing.Point(124, 159)
+        Me.İki.Name = "İki"
+        Me.İki.Size = New System.Drawing.Size(93, 80)
+        Me.İki.TabIndex = 26
+        Me.İki.Text = "2"
+        Me.İki.UseVisualStyleBackColor = True
         '
-        'Shereba
+        'Bir
         '
-        Me.Shereba.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Shereba.ForeColor = System.Drawing.Color.Black
-        Me.Shereba.Location = New System.Drawing.Point(25, 159)
-        Me.Shereba.Name = "Shereba"
-        Me.Shereba.Size = New System.Drawing.Size(93, 80)
-        Me.Shereba.TabIndex = 25
-        Me.Shereba.Text = "1"
-        Me.Shereba.UseVisualStyleBackColor = True
+        Me.Bir.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Bir.ForeColor = System.Drawing.Color.Black
+        Me.Bir.Location = New System.Drawing.Point(25, 159)
+        Me.Bir.Name = "Bir"
+        Me.Bir.Size = New System.Drawing.Size(93, 80)
+        Me.Bir.TabIndex = 25
+        Me.Bir.Text = "1"
+        Me.Bir.UseVisualStyleBackColor = True
         '
         'AnaPencere
         '
@@ -360,16 +360,16 @@ Partial Class AnaPencere
         Me.Controls.Add(Me.X)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.Yarı2)
-        Me.Controls.Add(Me.Zerox)
-        Me.Controls.Add(Me.Huo)
-        Me.Controls.Add(Me.Chowa)
-        Me.Controls.Add(Me.Ehtevge)
-        Me.Controls.Add(Me.Avaxa)
-        Me.Controls.Add(Me.Utran)
-        Me.Controls.Add(Me.İllevas)
-        Me.Controls.Add(Me.Ouzratch)
-        Me.Controls.Add(Me.Plouw)
-        Me.Controls.Add(Me.Shereba)
+        Me.Controls.Add(Me.Sıfır)
+        Me.Controls.Add(Me.Dokuz)
+        Me.Controls.Add(Me.Yedi)
+        Me.Controls.Add(Me.Sekiz)
+        Me.Controls.Add(Me.Altı)
+        Me.Controls.Add(Me.Beş)
+        Me.Controls.Add(Me.Dört)
+        Me.Controls.Add(Me.Üç)
+        Me.Controls.Add(Me.İki)
+        Me.Controls.Add(Me.Bir)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.Name = "AnaPencere"
@@ -398,14 +398,14 @@ Partial Class AnaPencere
     Friend WithEvents X As Button
     Friend WithEvents TextBox1 As TextBox
     Friend WithEvents Yarı2 As Button
-    Friend WithEvents Zerox As Button
-    Friend WithEvents Huo As Button
-    Friend WithEvents Chowa As Button
-    Friend WithEvents Ehtevge As Button
-    Friend WithEvents Avaxa As Button
-    Friend WithEvents Utran As Button
-    Friend WithEvents İllevas As Button
-    Friend WithEvents Ouzratch As Button
-    Friend WithEvents Plouw As Button
-    Friend WithEvents Shereba As Button
+    Friend WithEvents Sıfır As Button
+    Friend WithEvents Dokuz As Button
+    Friend WithEvents Yedi As Button
+    Friend WithEvents Sekiz As Button
+    Friend WithEvents Altı As Button
+    Friend WithEvents Beş As Button
+    Friend WithEvents Dört As Button
+    Friend WithEvents Üç As Button
+    Friend WithEvents İki As Button
+    Friend WithEvents Bir As Button
 End Class

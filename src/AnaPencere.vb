@@ -5,7 +5,7 @@ Public Class AnaPencere
     Dim sayi1, sayi2, sonuc, modsonuc As Double
     Dim isaret As String
 
-    Private Sub Shereba_Click(sender As Object, e As EventArgs) Handles Shereba.Click
+    Private Sub Bir_Click(sender As Object, e As EventArgs) Handles Bir.Click
         ' A lone "0" is replaced rather than extended, so no leading zero builds up. The other
         ' digit buttons follow the same rule.
         If TextBox1.Text = "0" Then
@@ -15,7 +15,7 @@ Public Class AnaPencere
         End If
     End Sub
 
-    Private Sub Plouw_Click(sender As Object, e As EventArgs) Handles Plouw.Click
+    Private Sub İki_Click(sender As Object, e As EventArgs) Handles İki.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "2"
         Else
@@ -23,7 +23,7 @@ Public Class AnaPencere
         End If
     End Sub
 
-    Private Sub Ouzratch_Click(sender As Object, e As EventArgs) Handles Ouzratch.Click
+    Private Sub Üç_Click(sender As Object, e As EventArgs) Handles Üç.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "3"
         Else
@@ -31,7 +31,7 @@ Public Class AnaPencere
         End If
     End Sub
 
-    Private Sub İllevas_Click(sender As Object, e As EventArgs) Handles İllevas.Click
+    Private Sub Dört_Click(sender As Object, e As EventArgs) Handles Dört.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "4"
         Else
@@ -39,7 +39,7 @@ Public Class AnaPencere
         End If
     End Sub
 
-    Private Sub Utran_Click(sender As Object, e As EventArgs) Handles Utran.Click
+    Private Sub Beş_Click(sender As Object, e As EventArgs) Handles Beş.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "5"
         Else
@@ -47,7 +47,7 @@ Public Class AnaPencere
         End If
     End Sub
 
-    Private Sub Avaxa_Click(sender As Object, e As EventArgs) Handles Avaxa.Click
+    Private Sub Altı_Click(sender As Object, e As EventArgs) Handles Altı.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "6"
         Else
@@ -56,7 +56,7 @@ Public Class AnaPencere
 
     End Sub
 
-    Private Sub Chowa_Click(sender As Object, e As EventArgs) Handles Chowa.Click
+    Private Sub Yedi_Click(sender As Object, e As EventArgs) Handles Yedi.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "7"
         Else
@@ -64,7 +64,7 @@ Public Class AnaPencere
         End If
     End Sub
 
-    Private Sub Ehtevge_Click(sender As Object, e As EventArgs) Handles Ehtevge.Click
+    Private Sub Sekiz_Click(sender As Object, e As EventArgs) Handles Sekiz.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "8"
         Else
@@ -216,7 +216,7 @@ Public Class AnaPencere
         My.Forms.EkBilgi.Show()
     End Sub
 
-    Private Sub Zerox_Click(sender As Object, e As EventArgs) Handles Zerox.Click
+    Private Sub Sıfır_Click(sender As Object, e As EventArgs) Handles Sıfır.Click
         ' Pressing 0 on a lone "0" keeps a single zero.
         If TextBox1.Text = "0" Then
             TextBox1.Text = "0"
@@ -265,7 +265,7 @@ Public Class AnaPencere
 
     End Sub
 
-    Private Sub Huo_Click(sender As Object, e As EventArgs) Handles Huo.Click
+    Private Sub Dokuz_Click(sender As Object, e As EventArgs) Handles Dokuz.Click
         If TextBox1.Text = "0" Then
             TextBox1.Text = "9"
         Else

@@ -13,11 +13,11 @@ Public Class AnaPencereTests
     <Fact>
     Public Sub Rakamlar()
         Dim p = Pencere()
-        Dim tuslar = {p.Zerox, p.Shereba, p.Plouw, p.Ouzratch, p.İllevas, p.Utran, p.Avaxa, p.Chowa, p.Ehtevge, p.Huo}
+        Dim tuslar = {p.Sıfır, p.Bir, p.İki, p.Üç, p.Dört, p.Beş, p.Altı, p.Yedi, p.Sekiz, p.Dokuz}
         For rakam = 0 To 9
             ' A lone 0 is replaced by the first digit, and the second is appended; 0 on 0 stays one 0.
             p.Pa5.PerformClick()
-            p.Zerox.PerformClick()
+            p.Sıfır.PerformClick()
             tuslar(rakam).PerformClick()
             tuslar(rakam).PerformClick()
             Assert.Equal(If(rakam = 0, "0", CStr(rakam * 11)), p.TextBox1.Text)
@@ -27,25 +27,25 @@ Public Class AnaPencereTests
     <Fact>
     Public Sub VirgülVeDörtİşlem()
         Dim p = Pencere()
-        p.Shereba.PerformClick()
+        p.Bir.PerformClick()
         p.Virgül.PerformClick()
-        p.Utran.PerformClick()
+        p.Beş.PerformClick()
         p.X.PerformClick()
-        p.Plouw.PerformClick()
+        p.İki.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("1,5 + 2 = 3,5", p.Label1.Text)
         Assert.Equal("3,5", p.TextBox1.Text)
         ' The result stays in the field for the next operator.
         p.M.PerformClick()
-        p.Plouw.PerformClick()
+        p.İki.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("3,5 * 2 = 7", p.Label1.Text)
         p.Z.PerformClick()
-        p.Plouw.PerformClick()
+        p.İki.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("7 / 2 = 3,5" & vbCrLf & "Kalan: 1", p.Label1.Text)
         p.Y.PerformClick()
-        p.Shereba.PerformClick()
+        p.Bir.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("3,5 - 1 = 2,5", p.Label1.Text)
         Assert.Equal("2,5", p.TextBox1.Text)
@@ -64,7 +64,7 @@ Public Class AnaPencereTests
     <Fact>
     Public Sub Yarısı()
         Dim p = Pencere()
-        p.Chowa.PerformClick()
+        p.Yedi.PerformClick()
         p.Yarı2.PerformClick()
         Assert.Equal("3,5", p.TextBox1.Text)
         ' A fraction is halved whole.
@@ -75,9 +75,9 @@ Public Class AnaPencereTests
     <Fact>
     Public Sub Sil()
         Dim p = Pencere()
-        p.Chowa.PerformClick()
+        p.Yedi.PerformClick()
         p.X.PerformClick()
-        p.Plouw.PerformClick()
+        p.İki.PerformClick()
         p.Pa5.PerformClick()
         Assert.Equal("", p.Label1.Text)
         Assert.Equal("", p.TextBox1.Text)
@@ -88,7 +88,7 @@ Public Class AnaPencereTests
         Dim p = Pencere()
         p.Pi.PerformClick()
         p.M.PerformClick()
-        p.Plouw.PerformClick()
+        p.İki.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("6,28318530718", p.TextBox1.Text)
     End Sub
