@@ -28,15 +28,15 @@ Partial Class AnaPencere
         Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Pa5 = New System.Windows.Forms.Button()
+        Me.Sil = New System.Windows.Forms.Button()
         Me.Eşittir = New System.Windows.Forms.Button()
-        Me.Bef3 = New System.Windows.Forms.Button()
-        Me.Bef4 = New System.Windows.Forms.Button()
+        Me.YardımDüğmesi = New System.Windows.Forms.Button()
+        Me.TemalarDüğmesi = New System.Windows.Forms.Button()
         Me.Pi = New System.Windows.Forms.Button()
-        Me.Z = New System.Windows.Forms.Button()
-        Me.M = New System.Windows.Forms.Button()
-        Me.Y = New System.Windows.Forms.Button()
-        Me.X = New System.Windows.Forms.Button()
+        Me.Bölü = New System.Windows.Forms.Button()
+        Me.Çarpı = New System.Windows.Forms.Button()
+        Me.Eksi = New System.Windows.Forms.Button()
+        Me.Artı = New System.Windows.Forms.Button()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
         Me.Yarı2 = New System.Windows.Forms.Button()
         Me.Sıfır = New System.Windows.Forms.Button()
@@ -107,17 +107,17 @@ Partial Class AnaPencere
         Me.Label1.TabIndex = 46
         Me.Label1.Text = "."
         '
-        'Pa5
+        'Sil
         '
-        Me.Pa5.AutoSize = True
-        Me.Pa5.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Pa5.ForeColor = System.Drawing.Color.Black
-        Me.Pa5.Location = New System.Drawing.Point(35, 538)
-        Me.Pa5.Name = "Pa5"
-        Me.Pa5.Size = New System.Drawing.Size(265, 65)
-        Me.Pa5.TabIndex = 45
-        Me.Pa5.Text = "Sil"
-        Me.Pa5.UseVisualStyleBackColor = True
+        Me.Sil.AutoSize = True
+        Me.Sil.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Sil.ForeColor = System.Drawing.Color.Black
+        Me.Sil.Location = New System.Drawing.Point(35, 538)
+        Me.Sil.Name = "Sil"
+        Me.Sil.Size = New System.Drawing.Size(265, 65)
+        Me.Sil.TabIndex = 45
+        Me.Sil.Text = "Sil"
+        Me.Sil.UseVisualStyleBackColor = True
         '
         'Eşittir
         '
@@ -131,28 +131,28 @@ Partial Class AnaPencere
         Me.Eşittir.Text = "="
         Me.Eşittir.UseVisualStyleBackColor = True
         '
-        'Bef3
+        'YardımDüğmesi
         '
-        Me.Bef3.Font = New System.Drawing.Font("Ubuntu", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Bef3.ForeColor = System.Drawing.Color.Black
-        Me.Bef3.Location = New System.Drawing.Point(560, 55)
-        Me.Bef3.Name = "Bef3"
-        Me.Bef3.Size = New System.Drawing.Size(111, 43)
-        Me.Bef3.TabIndex = 43
-        Me.Bef3.Text = "Yardım"
-        Me.Bef3.UseVisualStyleBackColor = True
+        Me.YardımDüğmesi.Font = New System.Drawing.Font("Ubuntu", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.YardımDüğmesi.ForeColor = System.Drawing.Color.Black
+        Me.YardımDüğmesi.Location = New System.Drawing.Point(560, 55)
+        Me.YardımDüğmesi.Name = "YardımDüğmesi"
+        Me.YardımDüğmesi.Size = New System.Drawing.Size(111, 43)
+        Me.YardımDüğmesi.TabIndex = 43
+        Me.YardımDüğmesi.Text = "Yardım"
+        Me.YardımDüğmesi.UseVisualStyleBackColor = True
         '
-        'Bef4
+        'TemalarDüğmesi
         '
-        Me.Bef4.BackColor = System.Drawing.Color.White
-        Me.Bef4.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Bef4.ForeColor = System.Drawing.Color.Black
-        Me.Bef4.Location = New System.Drawing.Point(434, 55)
-        Me.Bef4.Name = "Bef4"
-        Me.Bef4.Size = New System.Drawing.Size(111, 43)
-        Me.Bef4.TabIndex = 42
-        Me.Bef4.Text = "Temalar"
-        Me.Bef4.UseVisualStyleBackColor = False
+        Me.TemalarDüğmesi.BackColor = System.Drawing.Color.White
+        Me.TemalarDüğmesi.Font = New System.Drawing.Font("Microsoft Sans Serif", 15.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.TemalarDüğmesi.ForeColor = System.Drawing.Color.Black
+        Me.TemalarDüğmesi.Location = New System.Drawing.Point(434, 55)
+        Me.TemalarDüğmesi.Name = "TemalarDüğmesi"
+        Me.TemalarDüğmesi.Size = New System.Drawing.Size(111, 43)
+        Me.TemalarDüğmesi.TabIndex = 42
+        Me.TemalarDüğmesi.Text = "Temalar"
+        Me.TemalarDüğmesi.UseVisualStyleBackColor = False
         '
         'Pi
         '
@@ -165,49 +165,49 @@ Partial Class AnaPencere
         Me.Pi.Text = "π(Pi)"
         Me.Pi.UseVisualStyleBackColor = True
         '
-        'Z
+        'Bölü
         '
-        Me.Z.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Z.ForeColor = System.Drawing.Color.Black
-        Me.Z.Location = New System.Drawing.Point(560, 265)
-        Me.Z.Name = "Z"
-        Me.Z.Size = New System.Drawing.Size(111, 100)
-        Me.Z.TabIndex = 40
-        Me.Z.Text = "/"
-        Me.Z.UseVisualStyleBackColor = True
+        Me.Bölü.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Bölü.ForeColor = System.Drawing.Color.Black
+        Me.Bölü.Location = New System.Drawing.Point(560, 265)
+        Me.Bölü.Name = "Bölü"
+        Me.Bölü.Size = New System.Drawing.Size(111, 100)
+        Me.Bölü.TabIndex = 40
+        Me.Bölü.Text = "/"
+        Me.Bölü.UseVisualStyleBackColor = True
         '
-        'M
+        'Çarpı
         '
-        Me.M.Font = New System.Drawing.Font("Microsoft Sans Serif", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.M.ForeColor = System.Drawing.Color.Black
-        Me.M.Location = New System.Drawing.Point(443, 265)
-        Me.M.Name = "M"
-        Me.M.Size = New System.Drawing.Size(111, 100)
-        Me.M.TabIndex = 39
-        Me.M.Text = "*"
-        Me.M.UseVisualStyleBackColor = True
+        Me.Çarpı.Font = New System.Drawing.Font("Microsoft Sans Serif", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Çarpı.ForeColor = System.Drawing.Color.Black
+        Me.Çarpı.Location = New System.Drawing.Point(443, 265)
+        Me.Çarpı.Name = "Çarpı"
+        Me.Çarpı.Size = New System.Drawing.Size(111, 100)
+        Me.Çarpı.TabIndex = 39
+        Me.Çarpı.Text = "*"
+        Me.Çarpı.UseVisualStyleBackColor = True
         '
-        'Y
+        'Eksi
         '
-        Me.Y.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.Y.ForeColor = System.Drawing.Color.Black
-        Me.Y.Location = New System.Drawing.Point(560, 159)
-        Me.Y.Name = "Y"
-        Me.Y.Size = New System.Drawing.Size(111, 100)
-        Me.Y.TabIndex = 38
-        Me.Y.Text = "-"
-        Me.Y.UseVisualStyleBackColor = True
+        Me.Eksi.Font = New System.Drawing.Font("Microsoft Sans Serif", 24.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Eksi.ForeColor = System.Drawing.Color.Black
+        Me.Eksi.Location = New System.Drawing.Point(560, 159)
+        Me.Eksi.Name = "Eksi"
+        Me.Eksi.Size = New System.Drawing.Size(111, 100)
+        Me.Eksi.TabIndex = 38
+        Me.Eksi.Text = "-"
+        Me.Eksi.UseVisualStyleBackColor = True
         '
-        'X
+        'Artı
         '
-        Me.X.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
-        Me.X.ForeColor = System.Drawing.Color.Black
-        Me.X.Location = New System.Drawing.Point(443, 159)
-        Me.X.Name = "X"
-        Me.X.Size = New System.Drawing.Size(111, 100)
-        Me.X.TabIndex = 37
-        Me.X.Text = "+"
-        Me.X.UseVisualStyleBackColor = True
+        Me.Artı.Font = New System.Drawing.Font("Microsoft Sans Serif", 21.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.Artı.ForeColor = System.Drawing.Color.Black
+        Me.Artı.Location = New System.Drawing.Point(443, 159)
+        Me.Artı.Name = "Artı"
+        Me.Artı.Size = New System.Drawing.Size(111, 100)
+        Me.Artı.TabIndex = 37
+        Me.Artı.Text = "+"
+        Me.Artı.UseVisualStyleBackColor = True
         '
         'TextBox1
         '
@@ -349,15 +349,15 @@ Partial Class AnaPencere
         Me.Controls.Add(Me.Virgül)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.Pa5)
+        Me.Controls.Add(Me.Sil)
         Me.Controls.Add(Me.Eşittir)
-        Me.Controls.Add(Me.Bef3)
-        Me.Controls.Add(Me.Bef4)
+        Me.Controls.Add(Me.YardımDüğmesi)
+        Me.Controls.Add(Me.TemalarDüğmesi)
         Me.Controls.Add(Me.Pi)
-        Me.Controls.Add(Me.Z)
-        Me.Controls.Add(Me.M)
-        Me.Controls.Add(Me.Y)
-        Me.Controls.Add(Me.X)
+        Me.Controls.Add(Me.Bölü)
+        Me.Controls.Add(Me.Çarpı)
+        Me.Controls.Add(Me.Eksi)
+        Me.Controls.Add(Me.Artı)
         Me.Controls.Add(Me.TextBox1)
         Me.Controls.Add(Me.Yarı2)
         Me.Controls.Add(Me.Sıfır)
@@ -387,15 +387,15 @@ Partial Class AnaPencere
     Friend WithEvents ToolStrip1 As ToolStrip
     Friend WithEvents ToolStripButton1 As ToolStripButton
     Friend WithEvents Label1 As Label
-    Friend WithEvents Pa5 As Button
+    Friend WithEvents Sil As Button
     Friend WithEvents Eşittir As Button
-    Friend WithEvents Bef3 As Button
-    Friend WithEvents Bef4 As Button
+    Friend WithEvents YardımDüğmesi As Button
+    Friend WithEvents TemalarDüğmesi As Button
     Friend WithEvents Pi As Button
-    Friend WithEvents Z As Button
-    Friend WithEvents M As Button
-    Friend WithEvents Y As Button
-    Friend WithEvents X As Button
+    Friend WithEvents Bölü As Button
+    Friend WithEvents Çarpı As Button
+    Friend WithEvents Eksi As Button
+    Friend WithEvents Artı As Button
     Friend WithEvents TextBox1 As TextBox
     Friend WithEvents Yarı2 As Button
     Friend WithEvents Sıfır As Button

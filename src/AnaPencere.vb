@@ -73,60 +73,60 @@ Public Class AnaPencere
     End Sub
 
 
-    Private Sub X_Click(sender As Object, e As EventArgs) Handles X.Click
+    Private Sub Artı_Click(sender As Object, e As EventArgs) Handles Artı.Click
         ' A failed CDbl on empty or non-numeric text is swallowed before isaret is set, so the
-        ' operator and sayi1 stay as they were. Y, M and Z do the same.
+        ' operator and sayi1 stay as they were. Eksi, Çarpı and Bölü do the same.
         Try
             sayi1 = CDbl(TextBox1.Text)
             isaret = "arti"
             Label1.Text = CStr(sayi1) & " + "
             TextBox1.Text = ""
-            ' After an operator, M and Z stay disabled until Eşittir enables them again. X and Y
-            ' are never disabled.
-            M.Enabled = False
-            Z.Enabled = False
+            ' After an operator, Çarpı and Bölü stay disabled until Eşittir enables them again. Artı
+            ' and Eksi are never disabled.
+            Çarpı.Enabled = False
+            Bölü.Enabled = False
 
         Catch ex As Exception
 
         End Try
     End Sub
 
-    Private Sub Y_Click_1(sender As Object, e As EventArgs) Handles Y.Click
+    Private Sub Eksi_Click(sender As Object, e As EventArgs) Handles Eksi.Click
         Try
             sayi1 = CDbl(TextBox1.Text)
             isaret = "eksi"
             Label1.Text = CStr(sayi1) & " - "
             TextBox1.Text = ""
-            M.Enabled = False
-            Z.Enabled = False
+            Çarpı.Enabled = False
+            Bölü.Enabled = False
 
         Catch ex As Exception
 
         End Try
     End Sub
 
-    Private Sub M_Click_1(sender As Object, e As EventArgs) Handles M.Click
+    Private Sub Çarpı_Click(sender As Object, e As EventArgs) Handles Çarpı.Click
         Try
             sayi1 = CDbl(TextBox1.Text)
             isaret = "çarpı"
             Label1.Text = CStr(sayi1) & " * "
             TextBox1.Text = ""
-            M.Enabled = False
-            Z.Enabled = False
+            Çarpı.Enabled = False
+            Bölü.Enabled = False
 
         Catch ex As Exception
 
         End Try
     End Sub
 
-    Private Sub Z_Click_1(sender As Object, e As EventArgs) Handles Z.Click
+    Private Sub Bölü_Click(sender As Object, e As EventArgs) Handles Bölü.Click
         Try
             sayi1 = CDbl(TextBox1.Text)
             isaret = "bölme"
             Label1.Text = CStr(sayi1) & " / "
             TextBox1.Text = ""
-            M.Enabled = False
-            Z.Enabled = False
+            Çarpı.Enabled = False
+            Bölü.Enabled = False
 
         Catch ex As Exception
 
@@ -134,8 +134,8 @@ Public Class AnaPencere
     End Sub
 
     Private Sub Eşittir_Click(sender As Object, e As EventArgs) Handles Eşittir.Click
-        M.Enabled = True
-        Z.Enabled = True
+        Çarpı.Enabled = True
+        Bölü.Enabled = True
         ' An empty or non-numeric field leaves everything as it is.
         Try
             sayi2 = CDbl(TextBox1.Text)
@@ -197,7 +197,7 @@ Public Class AnaPencere
 
     End Sub
 
-    Private Sub Pa5_Click(sender As Object, e As EventArgs) Handles Pa5.Click
+    Private Sub Sil_Click(sender As Object, e As EventArgs) Handles Sil.Click
         ' isaret is not reset here, so a later Eşittir still applies the last chosen operator.
         TextBox1.Text = ""
         sayi1 = 0.0
@@ -208,11 +208,11 @@ Public Class AnaPencere
         Label1.Show()
     End Sub
 
-    Private Sub Bef4_Click(sender As Object, e As EventArgs) Handles Bef4.Click
+    Private Sub TemalarDüğmesi_Click(sender As Object, e As EventArgs) Handles TemalarDüğmesi.Click
         My.Forms.Temalar.Show()
     End Sub
 
-    Private Sub Bef3_Click(sender As Object, e As EventArgs) Handles Bef3.Click
+    Private Sub YardımDüğmesi_Click(sender As Object, e As EventArgs) Handles YardımDüğmesi.Click
         My.Forms.EkBilgi.Show()
     End Sub
 

@@ -16,7 +16,7 @@ Public Class AnaPencereTests
         Dim tuslar = {p.Sıfır, p.Bir, p.İki, p.Üç, p.Dört, p.Beş, p.Altı, p.Yedi, p.Sekiz, p.Dokuz}
         For rakam = 0 To 9
             ' A lone 0 is replaced by the first digit, and the second is appended; 0 on 0 stays one 0.
-            p.Pa5.PerformClick()
+            p.Sil.PerformClick()
             p.Sıfır.PerformClick()
             tuslar(rakam).PerformClick()
             tuslar(rakam).PerformClick()
@@ -30,21 +30,21 @@ Public Class AnaPencereTests
         p.Bir.PerformClick()
         p.Virgül.PerformClick()
         p.Beş.PerformClick()
-        p.X.PerformClick()
+        p.Artı.PerformClick()
         p.İki.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("1,5 + 2 = 3,5", p.Label1.Text)
         Assert.Equal("3,5", p.TextBox1.Text)
         ' The result stays in the field for the next operator.
-        p.M.PerformClick()
+        p.Çarpı.PerformClick()
         p.İki.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("3,5 * 2 = 7", p.Label1.Text)
-        p.Z.PerformClick()
+        p.Bölü.PerformClick()
         p.İki.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("7 / 2 = 3,5" & vbCrLf & "Kalan: 1", p.Label1.Text)
-        p.Y.PerformClick()
+        p.Eksi.PerformClick()
         p.Bir.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("3,5 - 1 = 2,5", p.Label1.Text)
@@ -54,7 +54,7 @@ Public Class AnaPencereTests
     <Fact>
     Public Sub BoşAlandaİşlemlerHiçbirŞeyiDeğiştirmez()
         Dim p = Pencere()
-        For Each tus In {p.X, p.Y, p.M, p.Z, p.Eşittir, p.Yarı2}
+        For Each tus In {p.Artı, p.Eksi, p.Çarpı, p.Bölü, p.Eşittir, p.Yarı2}
             tus.PerformClick()
         Next
         Assert.Equal(".", p.Label1.Text)
@@ -76,9 +76,9 @@ Public Class AnaPencereTests
     Public Sub Sil()
         Dim p = Pencere()
         p.Yedi.PerformClick()
-        p.X.PerformClick()
+        p.Artı.PerformClick()
         p.İki.PerformClick()
-        p.Pa5.PerformClick()
+        p.Sil.PerformClick()
         Assert.Equal("", p.Label1.Text)
         Assert.Equal("", p.TextBox1.Text)
     End Sub
@@ -87,7 +87,7 @@ Public Class AnaPencereTests
     Public Sub PiİleÇarpma()
         Dim p = Pencere()
         p.Pi.PerformClick()
-        p.M.PerformClick()
+        p.Çarpı.PerformClick()
         p.İki.PerformClick()
         p.Eşittir.PerformClick()
         Assert.Equal("6,28318530718", p.TextBox1.Text)
@@ -109,7 +109,7 @@ Public Class AnaPencereTests
     <Fact>
     Public Sub Temalar()
         Dim p = Pencere()
-        p.Bef4.PerformClick()
+        p.TemalarDüğmesi.PerformClick()
         Assert.True(My.Forms.Temalar.Visible)
         My.Forms.Temalar.Yeşil.PerformClick()
         Assert.Equal(Color.Green, p.BackColor)
@@ -124,7 +124,7 @@ Public Class AnaPencereTests
     <Fact>
     Public Sub Yardım()
         Dim p = Pencere()
-        p.Bef3.PerformClick()
+        p.YardımDüğmesi.PerformClick()
         Assert.True(My.Forms.EkBilgi.Visible)
         Assert.Equal("Yardım", My.Forms.EkBilgi.Text)
         Assert.Contains("Kalan", My.Forms.EkBilgi.Label1.Text)
