@@ -65,7 +65,7 @@ Partial Class AnaPencere
         '
         'ToolStrip1
         '
-        Me.ToolStrip1.BackgroundImage = My.Resources.Resources.asdf
+        Me.ToolStrip1.BackgroundImage = My.Resources.Resources.BaslikCubugu
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton1, Me.ToolStripButton2})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)

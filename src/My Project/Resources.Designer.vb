@@ -16,9 +16,9 @@ Namespace My.Resources
         End Property
 
         'The toolstrip's background.
-        Friend ReadOnly Property asdf() As System.Drawing.Bitmap
+        Friend ReadOnly Property BaslikCubugu() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("asdf"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("BaslikCubugu"), System.Drawing.Bitmap)
             End Get
         End Property
 
