@@ -1,7 +1,6 @@
 Public Class AnaPencere
 
 
-    Private isaeret As String
     Dim sayi1, sayi2, sonuc, modsonuc As Double
     Dim isaret As String
 
@@ -181,11 +180,8 @@ Public Class AnaPencere
 
     Private Sub Yarı2_Click(sender As Object, e As EventArgs) Handles Yarı2.Click
 
-        Dim degiskenin As Double
         Try
-            degiskenin = CDbl(TextBox1.Text)
-
-            TextBox1.Text = CStr(degiskenin / 2.0)
+            TextBox1.Text = CStr(CDbl(TextBox1.Text) / 2.0)
 
         Catch ex As Exception
 
@@ -250,13 +246,11 @@ Public Class AnaPencere
     End Sub
 
     Private Sub Virgül_Click(sender As Object, e As EventArgs) Handles Virgül.Click
-        Dim kolay As String
-        kolay = TextBox1.Text
         ' Both branches end with the current text followed by a comma.
         If TextBox1.Text.StartsWith(sayi1.ToString) Then
             TextBox1.Text += ","
         Else
-            TextBox1.Text = kolay.ToString + ","
+            TextBox1.Text = TextBox1.Text + ","
         End If
 
     End Sub
